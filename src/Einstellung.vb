@@ -52,6 +52,9 @@ Partial Public Class Einstellung
     Private downhops1 As String
     Private downhops2 As String
     Private downhops3 As String
+    Private SA As Integer
+    Private UA As Integer
+    Private GA As Integer
 
     ''' <summary>
     ''' Maps the model name in ComboBox18 to its device path and shows the start-up line. The text
@@ -132,5 +135,79 @@ Partial Public Class Einstellung
         ' { A:1:2, B:3:4 }".
         Label94.Text = "GLOBAL LIMITS: { " + downhops1 + downhops2 + downhops3 + " }"
 
+    End Sub
+
+    ''' <summary>
+    ''' Maps a reader combo's model name to its device path with the /dev/ttyS table that Frequenz
+    ''' knows. An unknown text gives Nothing, which VB joins as an empty string.
+    ''' </summary>
+    Private Function Geraet(ByVal Box As ComboBox) As String
+        Select Case Box.Text
+            Case "DBox2 Multicam" : Return "/dev/tts/1"
+            Case "DBox2 Cardreader" : Return "/dev/tts/0"
+            Case "Dreambox intern Oben" : Return "/dev/sci1"
+            Case "Dreambox intern Unten" : Return "/dev/sci0"
+            Case "Dreambox Cardreader" : Return "/dev/ttyUSB0"
+            Case "SC8in1_1" : Return "/dev/ttyS0"
+            Case "SC8in1_2" : Return "/dev/ttyS1"
+            Case "SC8in1_3" : Return "/dev/ttyS2"
+            Case "SC8in1_4" : Return "/dev/ttyS3"
+            Case "SC8in1_5" : Return "/dev/ttyS4"
+            Case "SC8in1_6" : Return "/dev/ttyS5"
+            Case "SC8in1_7" : Return "/dev/ttyS6"
+            Case "SC8in1_8" : Return "/dev/ttyS7"
+        End Select
+        Return Nothing
+    End Function
+
+    Private Sub Balance()
+        Label39.Text = "LOADBALANCE: " & Geraet(ComboBox10) & " " & TextBox13.Text & " " & Geraet(ComboBox11) & " " & _
+            TextBox14.Text & " " & Geraet(ComboBox12) & " " & TextBox15.Text
+    End Sub
+
+    Private Sub WRITE_DELAY()
+        Label74.Text = "SMARTCARD WRITE DELAY: " & Geraet(ComboBox9) & " " & TextBox12.Text
+    End Sub
+
+    Private Sub Camdata()
+        Label80.Text = "CAMDATA: " & Geraet(ComboBox8) & " " & MaskedTextBox3.Text
+    End Sub
+
+    Private Sub Camkey()
+        Label121.Text = "CAMKEY: " & Geraet(ComboBox7) & " " & MaskedTextBox2.Text
+    End Sub
+
+    Private Sub Pin()
+        Label122.Text = "PIN: " & Geraet(ComboBox6) & " " & TextBox11.Text
+    End Sub
+
+    Private Sub BOXKEY()
+        Label123.Text = "BOXKEY: " & Geraet(ComboBox5) & " " & MaskedTextBox1.Text
+    End Sub
+
+    Private Sub Serial_USB()
+        Label124.Text = "SERIAL READER: " & Geraet(ComboBox3) & " " & ComboBox4.Text
+    End Sub
+
+    Private Sub BEEF()
+        Label125.Text = "BEEF ID: " & TextBox3.Text & " " & TextBox4.Text & " " & TextBox5.Text & " " & TextBox6.Text & " " & _
+            TextBox7.Text & " " & TextBox8.Text & " " & TextBox9.Text & " " & TextBox10.Text & " " & Geraet(ComboBox2)
+    End Sub
+
+    ''' <summary>
+    ''' Writes one CCcam.cfg line per preview label, in the order of the tabs, to "test.txt" in the
+    ''' current directory and copies it to "test.txt.tmp", replacing an earlier pair.
+    ''' </summary>
+    Private Sub Dummy_File()
+        System.IO.File.WriteAllLines("test.txt", New String() { _
+            Label42.Text, Label74.Text, Label122.Text, Label123.Text, Label121.Text, Label80.Text, _
+            Label125.Text, Label124.Text, Label39.Text, Label64.Text, Label116.Text, Label130.Text, _
+            Label66.Text, Label41.Text, Label44.Text, Label65.Text, Label87.Text, Label94.Text, _
+            Label92.Text, Label129.Text, Label128.Text, Label114.Text, Label96.Text, Label118.Text, _
+            Label97.Text, Label68.Text, Label69.Text, Label72.Text, Label119.Text, Label70.Text, _
+            Label71.Text, Label73.Text, Label120.Text, Label75.Text, Label79.Text, Label76.Text, _
+            Label81.Text, Label86.Text, Label84.Text, Label82.Text, Label99.Text, Label101.Text, _
+            Label102.Text, Label106.Text, Label108.Text, Label109.Text, Label112.Text})
+        System.IO.File.Copy("test.txt", "test.txt.tmp", True)
     End Sub
 End Class
