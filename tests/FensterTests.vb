@@ -15,7 +15,7 @@ Public Class FensterTests
         My.Forms.Form1.EinstellungToolStripMenuItem.PerformClick()
         Assert.False(My.Forms.Form1.Visible)
         Assert.True(My.Forms.Einstellung.Visible)
-        My.Forms.Einstellung.Hide()
+        My.Forms.Einstellung.Close()
 
         My.Forms.Form1.Show()
         My.Forms.Form1.InfoToolStripMenuItem.PerformClick()
