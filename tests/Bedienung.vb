@@ -1,9 +1,11 @@
 Imports System.Reflection
 
+' The windows share My.Forms' default instances and My.Settings, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Raises a control's protected On... methods, as a user's click, key press or key release would.
 ''' </summary>
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Module Bedienung
 
     Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
