@@ -383,6 +383,10 @@ Partial Public Class Einstellung
         End If
     End Sub
 
+    Private Sub TextBox10_KeyUP(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox10.KeyUp
+        BEEF()
+    End Sub
+
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         Serial_USB()
     End Sub

@@ -852,6 +852,7 @@ Partial Class Einstellung
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(150, 20)
         Me.ComboBox15.TabIndex = 2
+        Me.ComboBox15.Text = "aus"
         '
         'TextBox27
         '
@@ -874,6 +875,7 @@ Partial Class Einstellung
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(150, 20)
         Me.ComboBox16.TabIndex = 5
+        Me.ComboBox16.Text = "aus"
         '
         'TextBox28
         '
@@ -896,6 +898,7 @@ Partial Class Einstellung
         Me.ComboBox17.Name = "ComboBox17"
         Me.ComboBox17.Size = New System.Drawing.Size(150, 20)
         Me.ComboBox17.TabIndex = 8
+        Me.ComboBox17.Text = "aus"
         '
         'TextBox29
         '
@@ -916,7 +919,7 @@ Partial Class Einstellung
         Me.Label94.AutoSize = True
         Me.Label94.Location = New System.Drawing.Point(8, 123)
         Me.Label94.Name = "Label94"
-        Me.Label94.Text = "GLOBAL LIMITS: { ::, ::, :: }"
+        Me.Label94.Text = "GLOBAL LIMITS: {  }"
         '
         'TextBox30
         '

@@ -25,11 +25,13 @@ Public Class ZeilenTests
             TypeInto(f.MaskedTextBox3, "00112233445566778899aabbccddeeff")
             Assert.Equal("CAMDATA: /dev/ttyS3 00 11 22 33 44 55 66 77 88 99 aa bb cc dd ee ff", f.Label80.Text)
 
+            ' The eighth box may hold the value saved by an earlier run; the line must take it from the typing.
+            f.TextBox10.Clear()
+            f.ComboBox2.SelectedItem = "DBox2 Cardreader"
             Dim beef = {f.TextBox3, f.TextBox4, f.TextBox5, f.TextBox6, f.TextBox7, f.TextBox8, f.TextBox9, f.TextBox10}
             For i = 0 To 7
                 TypeInto(beef(i), "b" & i)
             Next
-            f.ComboBox2.SelectedItem = "DBox2 Cardreader"
             Assert.Equal("BEEF ID: b0 b1 b2 b3 b4 b5 b6 b7 /dev/tts/0", f.Label125.Text)
 
             f.ComboBox3.SelectedItem = "Dreambox Cardreader"
@@ -97,7 +99,6 @@ Public Class ZeilenTests
             f.ComboBox16.SelectedItem = "0500"
             TypeInto(f.TextBox28, "cd")
             TypeInto(f.TextBox42, "3")
-            f.ComboBox17.SelectedIndex = 0
             Assert.Equal("GLOBAL LIMITS: { 0100:ab:2, 0500:cd:3 }", f.Label94.Text)
 
             TypeInto(f.TextBox30, "1")
