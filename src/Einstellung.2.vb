@@ -3,8 +3,7 @@ Partial Public Class Einstellung
 
     Private Sub Check_Button()
         ' Reader is a field shared with Frequenz and the ComboBox13 handler. If the text matches
-        ' none of these entries, Reader keeps whatever the last of those three set, so Label66 can
-        ' show another combo's device.
+        ' none of these entries, Reader is cleared, so Label66 never shows another combo's device.
         If ComboBox14.Text = "DBox2 Multicam" Then
             Reader = "/dev/tts/1"
         ElseIf ComboBox14.Text = "DBox2 Cardreader" Then
@@ -34,6 +33,8 @@ Partial Public Class Einstellung
             Reader = "/dev/tts/0_6"
         ElseIf ComboBox14.Text = "SC8in1_8" Then
             Reader = "/dev/tts/0_7"
+        Else
+            Reader = Nothing
         End If
 
         ' SA, UA and GA take the distinct bit values 1, 2 and 4, so their sum is 0 to 7 and names
@@ -94,6 +95,8 @@ Partial Public Class Einstellung
             Reader = "/dev/ttyS6"
         ElseIf ComboBox1.Text = "SC8in1_8" Then
             Reader = "/dev/ttyS7"
+        Else
+            Reader = Nothing
         End If
         ' TextBox1 accepts only digits and backspace, but the text is appended as it stands. An
         ' empty box leaves the line ending in a bare space.

@@ -242,7 +242,7 @@ Partial Public Class Einstellung
     End Sub
 
     Private Sub TextBox37_KeyUP(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox37.KeyUp
-        Label112.Text = "CCcam.prio: " + TextBox37.Text + "/" + "warnings.txt"
+        Label112.Text = "LOG WARNINGS: " + TextBox37.Text + "/" + "warnings.txt"
     End Sub
 
     Private Sub MaskedTextBox4_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox4.KeyUp

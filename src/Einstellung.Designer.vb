@@ -1335,7 +1335,7 @@ Partial Class Einstellung
         Me.Label112.AutoSize = True
         Me.Label112.Location = New System.Drawing.Point(430, 179)
         Me.Label112.Name = "Label112"
-        Me.Label112.Text = "CCcam.prio: /warnings.txt"
+        Me.Label112.Text = "LOG WARNINGS: /warnings.txt"
         '
         'Einstellung
         '

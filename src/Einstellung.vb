@@ -58,8 +58,8 @@ Partial Public Class Einstellung
 
     ''' <summary>
     ''' Maps the model name in ComboBox18 to its device path and shows the start-up line. The text
-    ''' must match an entry exactly. If nothing matches, Reader keeps its earlier path. Before any
-    ''' match it is Nothing, which VB joins as an empty string.
+    ''' must match an entry exactly. If nothing matches, Reader is Nothing, which VB joins as an
+    ''' empty string.
     ''' </summary>
     Private Sub Version()
         If ComboBox18.Text = "DBox2 Multicam" Then
@@ -88,7 +88,8 @@ Partial Public Class Einstellung
             Reader = "/dev/ttyS6"
         ElseIf ComboBox18.Text = "SC8in1_8" Then
             Reader = "/dev/ttyS7"
-
+        Else
+            Reader = Nothing
         End If
         ' Example: "SC8in1_3" with TextBox40 set to "abc" gives "POSTINIT:  /dev/ttyS2 abc", with
         ' two spaces after the colon.

@@ -174,7 +174,7 @@ Public Class ZeilenTests
             TypeInto(f.TextBox35, "/var/etc")
             Assert.Equal("CCcam.prio: /var/etc/CCcam.prio", f.Label109.Text)
             TypeInto(f.TextBox37, "/tmp")
-            Assert.Equal("CCcam.prio: /tmp/warnings.txt", f.Label112.Text)
+            Assert.Equal("LOG WARNINGS: /tmp/warnings.txt", f.Label112.Text)
         End Using
     End Sub
 
@@ -235,10 +235,10 @@ Public Class ZeilenTests
             f.ComboBox1.SelectedItem = "SC8in1_1"
             Assert.StartsWith("SMARTCARD CLOCK FREQUENCY: /dev/ttyS0 ", f.Label42.Text)
 
-            ' The shared Reader field: an unknown text keeps the device another combo set last.
+            ' The shared Reader field: an unknown text shows no device, not the one another combo set last.
             f.ComboBox14.Text = "unbekannt"
             ClickOn(f.CheckBox1)
-            Assert.StartsWith("B: /dev/ttyS0 ", f.Label66.Text)
+            Assert.StartsWith("B:  0", f.Label66.Text)
 
             ' The routines with the shared lookup show no device for an unknown text.
             f.ComboBox9.Text = "unbekannt"
