@@ -33,7 +33,7 @@ Public Class Info
             Label2.Text = "Verschlüsselungstyp"
         ElseIf ListBox1.SelectedItem = "0602" = True Then
             Label1.Text = "Pehla/ANT1/Pink/Orion"
-            Label2.Text = "(13E/16E/53E/80E"
+            Label2.Text = "(13E/16E/53E/80E)"
         ElseIf ListBox1.SelectedItem = "0600" = True Then
             Label1.Text = "Irdeto CAid"
             Label2.Text = "Verschlüsselungstyp"
@@ -159,7 +159,7 @@ Public Class Info
             Label2.Text = "(19E)"
         ElseIf ListBox1.SelectedItem = "0D03" = True Then
             Label1.Text = "CS Link Premium/Turner/Sky Link/Xtra Music/Digiturk"
-            Label2.Text = "(13E/19E,23E"
+            Label2.Text = "(13E/19E/23E)"
         ElseIf ListBox1.SelectedItem = "0D04" = True Then
             Label1.Text = " DMC/KabelVision"
             Label2.Text = "(15W)"
