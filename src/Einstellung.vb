@@ -98,22 +98,23 @@ Partial Public Class Einstellung
 
     ''' <summary>
     ''' Builds the limits line from three rows, each a combo plus two text boxes. Index 0 in a row's
-    ''' combo turns that row off: its part becomes empty and its two text boxes are cleared.
+    ''' combo, or a later row's combo blanked here, turns that row off: its part becomes empty and
+    ''' its two text boxes are cleared.
     ''' </summary>
     Private Sub Hops()
         If ComboBox15.SelectedIndex = 0 Then
             downhops1 = ""
             TextBox27.Clear()
             TextBox41.Clear()
-            ' Turning off the first row also blanks the text of the second and third combos before
-            ' they are checked below.
+            ' Turning off the first row also blanks the text of the second and third combos, so the
+            ' checks below find those rows off too.
             ComboBox16.Text = ""
             ComboBox17.Text = ""
         Else
             downhops1 = ComboBox15.Text + ":" + TextBox27.Text + ":" + TextBox41.Text
         End If
 
-        If ComboBox16.SelectedIndex = 0 Then
+        If ComboBox16.SelectedIndex = 0 OrElse ComboBox16.Text = "" Then
             downhops2 = ""
             TextBox28.Clear()
             TextBox42.Clear()
@@ -124,7 +125,7 @@ Partial Public Class Einstellung
             downhops2 = ", " + ComboBox16.Text + ":" + TextBox28.Text + ":" + TextBox42.Text
         End If
 
-        If ComboBox17.SelectedIndex = 0 Then
+        If ComboBox17.SelectedIndex = 0 OrElse ComboBox17.Text = "" Then
             downhops3 = ""
             TextBox29.Clear()
             TextBox43.Clear()

@@ -223,6 +223,16 @@ Public Class ZeilenTests
             Assert.False(f.ComboBox16.Enabled)
             Assert.Equal("", f.ComboBox16.Text)
             Assert.Equal("GLOBAL LIMITS: {  }", f.Label94.Text)
+
+            ' A row still set when an earlier one is turned off is left out, not joined as ", ::".
+            f.ComboBox15.SelectedItem = "0100"
+            f.ComboBox16.SelectedItem = "0500"
+            f.ComboBox17.SelectedItem = "0600"
+            f.ComboBox16.SelectedIndex = 0
+            Assert.Equal("GLOBAL LIMITS: { 0100:: }", f.Label94.Text)
+            f.ComboBox16.SelectedItem = "0500"
+            f.ComboBox15.SelectedIndex = 0
+            Assert.Equal("GLOBAL LIMITS: {  }", f.Label94.Text)
         End Using
     End Sub
 
