@@ -136,7 +136,7 @@ Partial Public Class Einstellung
     ''' Closing by the window frame ends up here. It repeats the save and the return to Form1 so the
     ''' outcome matches the menu item.
     ''' </summary>
-    Private Sub Einstellung_Line_close(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub Einstellung_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         My.Settings.Save()
         Me.Hide()
         Form1.Show()
@@ -147,15 +147,15 @@ Partial Public Class Einstellung
     ''' Click, so Check_Button sees the new state. Setting Checked in code does not raise Click, so
     ''' that does not refresh the preview.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
+    Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
         Check_Button()
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
+    Private Sub CheckBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
         Check_Button()
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.Click
+    Private Sub CheckBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.Click
         Check_Button()
     End Sub
 
@@ -183,18 +183,18 @@ Partial Public Class Einstellung
     ''' KeyPress fires before the character is inserted, so the preview is rebuilt on KeyUp, when
     ''' TextBox1.Text already contains it.
     ''' </summary>
-    Private Sub TextBox1_TextKeyUP(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyUp
+    Private Sub TextBox1_KeyUP(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyUp
         Frequenz()
     End Sub
 
-    Private Sub CheckBox13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox13.Click
+    Private Sub CheckBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox13.Click
         If CheckBox13.Checked = True Then
             Label41.Text = "DISABLE EMM: yes"
         Else : Label41.Text = "DISABLE EMM: no"
         End If
     End Sub
 
-    Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.Click
+    Private Sub CheckBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.Click
         If CheckBox14.Checked = True Then
             Label44.Text = "EXTRA EMM LEVEL: yes"
         Else : Label44.Text = "EXTRA EMM LEVEL: no"
@@ -291,7 +291,7 @@ Partial Public Class Einstellung
         End If
     End Sub
 
-    Private Sub TextBox5KeyUP(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox5.KeyUp
+    Private Sub TextBox5_KeyUP(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox5.KeyUp
         BEEF()
     End Sub
 
@@ -429,10 +429,9 @@ Partial Public Class Einstellung
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this is wired to KeyUp, so BOXKEY runs after every key release in
-    ''' MaskedTextBox1.
+    ''' This is wired to KeyUp, so BOXKEY runs after every key release in MaskedTextBox1.
     ''' </summary>
-    Private Sub MaskedTextBox1_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox1.KeyUp
+    Private Sub MaskedTextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox1.KeyUp
         BOXKEY()
     End Sub
 
@@ -482,9 +481,9 @@ Partial Public Class Einstellung
     End Sub
 
     ''' <summary>
-    ''' This is wired to KeyUp, not to mask rejection, so Camkey refreshes after each key.
+    ''' This is wired to KeyUp, so Camkey refreshes after each key.
     ''' </summary>
-    Private Sub MaskedTextBox2_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox2.KeyUp
+    Private Sub MaskedTextBox2_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox2.KeyUp
         Camkey()
     End Sub
 
@@ -510,7 +509,7 @@ Partial Public Class Einstellung
     ''' <summary>
     ''' This is wired to KeyUp, so Camdata refreshes after each key, including rejected ones.
     ''' </summary>
-    Private Sub MaskedTextBox3_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox3.KeyUp
+    Private Sub MaskedTextBox3_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox3.KeyUp
         Camdata()
     End Sub
 
@@ -680,7 +679,7 @@ Partial Public Class Einstellung
     ''' This must build the same text as the TextBox26 KeyUp handler, so the preview agrees no
     ''' matter which control changed last.
     ''' </summary>
-    Private Sub CheckBox11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.Click
+    Private Sub CheckBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.Click
         If CheckBox11.Checked = False Then
             Label87.Text = "SERVER LISTEN PORT: " & TextBox26.Text
         Else : Label87.Text = "SERVER LISTEN PORT: 0"
@@ -869,21 +868,21 @@ Partial Public Class Einstellung
         Label92.Text = "MINIMUM DOWNHOPS: " & TextBox30.Text
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
+    Private Sub CheckBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
         If CheckBox4.Checked = True Then
             Label97.Text = "ALLOW TELNETINFO: yes"
         Else : Label97.Text = "ALLOW TELNETINFO: no"
         End If
     End Sub
 
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.Click
+    Private Sub CheckBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.Click
         If CheckBox5.Checked = True Then
             Label119.Text = "ALLOW WEBINFO: yes"
         Else : Label119.Text = "ALLOW WEBINFO: no"
         End If
     End Sub
 
-    Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.Click
+    Private Sub CheckBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.Click
         If CheckBox6.Checked = True Then
             Label120.Text = "SHOW EXTENEDED CLIENT INFO: yes"
         Else : Label120.Text = "SHOW EXTENEDED CLIENT INFO: no"

@@ -115,7 +115,7 @@ Partial Public Class Einstellung
         Label75.Text = "OSD PORT: " + TextBox22.Text
     End Sub
 
-    Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.Click
+    Private Sub CheckBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.Click
         If CheckBox9.Checked = True Then
             Label86.Text = "MINI OSD: yes"
         Else
@@ -123,7 +123,7 @@ Partial Public Class Einstellung
         End If
     End Sub
 
-    Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.Click
+    Private Sub CheckBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.Click
         If CheckBox10.Checked = True Then
             Label84.Text = "DEBUG: yes"
         Else
@@ -131,7 +131,7 @@ Partial Public Class Einstellung
         End If
     End Sub
 
-    Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.Click
+    Private Sub CheckBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.Click
         If CheckBox8.Checked = True Then
             Label82.Text = "SHOW TIMING: yes"
         Else
@@ -139,7 +139,7 @@ Partial Public Class Einstellung
         End If
     End Sub
 
-    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.Click
+    Private Sub CheckBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.Click
         If CheckBox12.Checked = True Then
             Label96.Text = "NEWCAMD CONF: yes"
         Else
@@ -245,7 +245,7 @@ Partial Public Class Einstellung
         Label112.Text = "LOG WARNINGS: " + TextBox37.Text + "/" + "warnings.txt"
     End Sub
 
-    Private Sub MaskedTextBox4_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox4.KeyUp
+    Private Sub MaskedTextBox4_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox4.KeyUp
         Label114.Text = "MINIMUM CLIENT VERSION: " + MaskedTextBox4.Text
     End Sub
 
